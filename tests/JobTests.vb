@@ -45,19 +45,17 @@ Public Class JobTests
 
     <Fact>
     Public Sub ChooseSecurityFrontsGeneratorAndFallsBackToRandom()
-        form.CustomToolStripMenuItem.PerformClick()
-        form.WPAToolStripMenuItem.PerformClick()
-        Assert.Equal("WPA", form.btnMethod.Text)
-        Assert.Equal("Type - Random", form.btnType.Text)
-        Assert.True(InFront(form.WpaCtrl))
-        Assert.True(InFront(form.WpaCtrl.gbRandom))
+        ChooseSecurityFromCustom(form.WPAToolStripMenuItem, "WPA", form.WpaCtrl, form.WpaCtrl.gbRandom)
+        ChooseSecurityFromCustom(form.WEPToolStripMenuItem, "WEP", form.WepCtrl, form.WepCtrl.gbRandom)
+    End Sub
 
+    Private Sub ChooseSecurityFromCustom(ByVal item As ToolStripMenuItem, ByVal name As String, ByVal generator As Control, ByVal randomGroup As Control)
         form.CustomToolStripMenuItem.PerformClick()
-        form.WEPToolStripMenuItem.PerformClick()
-        Assert.Equal("WEP", form.btnMethod.Text)
+        item.PerformClick()
+        Assert.Equal(name, form.btnMethod.Text)
         Assert.Equal("Type - Random", form.btnType.Text)
-        Assert.True(InFront(form.WepCtrl))
-        Assert.True(InFront(form.WepCtrl.gbRandom))
+        Assert.True(InFront(generator))
+        Assert.True(InFront(randomGroup))
     End Sub
 
     <Fact>
