@@ -1,12 +1,12 @@
 Public Class WPA
-    Dim allowedChars() As String = {"!", Chr(34), "#", "$", "%", "&", Chr(34), "(", ")", "*", "+", ",", "-", ".", "/", "0", "1", "2", "3", "4", "5", _
+    Dim allowedChars() As String = {"!", Chr(34), "#", "$", "%", "&", "'", "(", ")", "*", "+", ",", "-", ".", "/", "0", "1", "2", "3", "4", "5", _
                                     "6", "7", "8", "9", ":", ";", "<", "=", ">", "?", "@", "A", "a", "B", "b", "C", "c", "D", "d", "E", "e", "F", "f", _
                                     "G", "g", "H", "h", "I", "i", "J", "j", "K", "k", "L", "l", "M", "m", "N", "n", "O", "o", "P", "p", "Q", "q", "R", _
-                                    "r", "S", "s", "T", "t", "U", "u", "V", "v", "W", "w", "X", "x", "Y", "y", "Z", "z", "[", "\", "]", "^", "_", Chr(34), _
+                                    "r", "S", "s", "T", "t", "U", "u", "V", "v", "W", "w", "X", "x", "Y", "y", "Z", "z", "[", "\", "]", "^", "_", "`", _
                                     "{", "|", "}", "~"}
 
-    Public symbols() As String = {"!", Chr(34), "#", "$", "%", "&", Chr(34), "(", ")", "*", "+", ",", "-", ".", "/", ":", ";", "<", "=", ">", "?", "@", "[", _
-                           "\", "]", "^", "_", Chr(34), "{", "|", "}", "~"}
+    Public symbols() As String = {"!", Chr(34), "#", "$", "%", "&", "'", "(", ")", "*", "+", ",", "-", ".", "/", ":", ";", "<", "=", ">", "?", "@", "[", _
+                           "\", "]", "^", "_", "`", "{", "|", "}", "~"}
     Public numbers() As String = {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9"}
     Public letters() As String = {"A", "a", "B", "b", "C", "c", "D", "d", "E", "e", "F", "f", "G", "g", "H", "h", "I", "i", "J", "j", "K", "k", "L", "l", "M",
                                   "m", "N", "n", "O", "o", "P", "p", "Q", "q", "R", "r", "S", "s", "T", "t", "U", "u", "V", "v", "W", "w", "X", "x", "Y", "y", "Z", "z"}
@@ -79,8 +79,8 @@ Public Class WPA
         Dim wpa As String = Nothing
         Dim chosenElement As Int16 = 0
 
-        ' With oLen 1, exactly one flag must be set. Any other combination appends nothing and
-        ' returns Nothing.
+        ' With oLen 1, exactly one flag must be set, and otherwise at least one. Any other combination
+        ' appends nothing and returns Nothing.
         If oLen = 1 Then
             If letType = True And symType = False And numType = False Then
                 For x As Int16 = 1 To (cLen)
@@ -95,7 +95,7 @@ Public Class WPA
                     wpa = wpa + symbols(newRandom.Next(0, symbols.Length))
                 Next
             End If
-        Else
+        ElseIf letType Or numType Or symType Then
             Dim availableElements As New List(Of Int16)
             If letType Then availableElements.Add(1)
             If numType Then availableElements.Add(2)

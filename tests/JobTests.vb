@@ -5,7 +5,7 @@ Imports Wireless_Security_Key_Generator
 Public Class JobTests
     Implements IDisposable
 
-    Private Const AllowedChars As String = "!""#$%&()*+,-./0123456789:;<=>?@ABCDEFGHIJKLMNOPQRSTUVWXYZ[\]^_abcdefghijklmnopqrstuvwxyz{|}~"
+    Private Const AllowedChars As String = "!""#$%&'()*+,-./0123456789:;<=>?@ABCDEFGHIJKLMNOPQRSTUVWXYZ[\]^_`abcdefghijklmnopqrstuvwxyz{|}~"
     Private Const Letters As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz"
     Private Const Numbers As String = "0123456789"
 
@@ -164,6 +164,7 @@ Public Class JobTests
         wpa.cbNumbers.Checked = False
         wpa.btnGenerate.PerformClick()
         Assert.Equal(before, wpa.txtSecurityCode.Text)
+        Assert.Null(New WPA().GenerateManualCustom(40, 2, False, False, False))
     End Sub
 
     <Fact>
