@@ -8,20 +8,20 @@ Public Class WEPControl
         ' -1, no case matches and the click does nothing.
         Select Case cbSecurityType.SelectedIndex
             Case 0
-                Dim x As New WEP
-                x.Generate64Bits(Me.txtAscii.Text, Me.txtHex.Text)
+                Dim keyGen As New WEP
+                keyGen.Generate64Bits(Me.txtAscii.Text, Me.txtHex.Text)
 
             Case 1
-                Dim x As New WEP
-                x.Generate128Bits(Me.txtAscii.Text, Me.txtHex.Text)
+                Dim keyGen As New WEP
+                keyGen.Generate128Bits(Me.txtAscii.Text, Me.txtHex.Text)
 
             Case 2
-                Dim x As New WEP
-                x.Generate152Bits(Me.txtAscii.Text, Me.txtHex.Text)
+                Dim keyGen As New WEP
+                keyGen.Generate152Bits(Me.txtAscii.Text, Me.txtHex.Text)
 
             Case 3
-                Dim x As New WEP
-                x.Generate256Bits(Me.txtAscii.Text, Me.txtHex.Text)
+                Dim keyGen As New WEP
+                keyGen.Generate256Bits(Me.txtAscii.Text, Me.txtHex.Text)
         End Select
     End Sub
 
@@ -43,9 +43,9 @@ Public Class WEPControl
     End Sub
 
     Private Sub btnGenerateWEPCustom_Click(sender As Object, e As EventArgs) Handles btnGenerateWEPCustom.Click
-        Dim x As New WEP
+        Dim keyGen As New WEP
         Me.txtAscii.Text = txtPhrase.Text
-        Me.txtHex.Text = x.GenerateCustom(Me.txtPhrase.Text)
+        Me.txtHex.Text = keyGen.GenerateCustom(Me.txtPhrase.Text)
     End Sub
 
     Private Sub btnCopyAscii_Click(sender As Object, e As EventArgs) Handles btnCopyAscii.Click

@@ -14,11 +14,11 @@ Public Class WPAControl
     End Sub
 
     Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
-        Dim strKeyGen As New WPA
+        Dim keyGen As New WPA
 
         ' Any other index, including -1 when the typed text matches no item, generates nothing.
         If combChars.SelectedIndex = 0 Then
-            txtSecurityCode.Text = strKeyGen.GenerateCustom(numLength.Value)
+            txtSecurityCode.Text = keyGen.GenerateCustom(numLength.Value)
         ElseIf combChars.SelectedIndex = 1 Then
 
             Dim intNumOfCheck As Integer = 0
@@ -32,45 +32,45 @@ Public Class WPAControl
             If intNumOfCheck = 1 Then
 
                 If cbLetters.Checked = True Then
-                    txtSecurityCode.Text = strKeyGen.GenerateManualCustom(numLength.Value, 1, True, False, False)
+                    txtSecurityCode.Text = keyGen.GenerateManualCustom(numLength.Value, 1, True, False, False)
                 ElseIf cbNumbers.Checked = True Then
-                    txtSecurityCode.Text = strKeyGen.GenerateManualCustom(numLength.Value, 1, False, True, False)
+                    txtSecurityCode.Text = keyGen.GenerateManualCustom(numLength.Value, 1, False, True, False)
                 ElseIf cbSymbols.Checked = True Then
-                    txtSecurityCode.Text = strKeyGen.GenerateManualCustom(numLength.Value, 1, False, False, True)
+                    txtSecurityCode.Text = keyGen.GenerateManualCustom(numLength.Value, 1, False, False, True)
                 End If
 
             Else 'Second Condition: Two or all options are selected
 
-                Dim intCustomL, intCustomN, intCustomS As Boolean
+                Dim blnCustomL, blnCustomN, blnCustomS As Boolean
 
                 If cbLetters.Checked = True Then
-                    intCustomL = True
+                    blnCustomL = True
                 Else
-                    intCustomL = False
+                    blnCustomL = False
 
                 End If
 
                 If cbNumbers.Checked = True Then
-                    intCustomN = True
+                    blnCustomN = True
                 Else
-                    intCustomN = False
+                    blnCustomN = False
                 End If
 
                 If cbSymbols.Checked = True Then
-                    intCustomS = True
+                    blnCustomS = True
                 Else
-                    intCustomS = False
+                    blnCustomS = False
                 End If
 
                 ' The second argument is the number of checked boxes. When none are checked,
                 ' neither branch runs and the key shown stays as it was.
                 If intNumOfCheck = 2 Then
 
-                    txtSecurityCode.Text = strKeyGen.GenerateManualCustom(numLength.Value, 2, intCustomL, intCustomN, intCustomS)
+                    txtSecurityCode.Text = keyGen.GenerateManualCustom(numLength.Value, 2, blnCustomL, blnCustomN, blnCustomS)
 
                 ElseIf intNumOfCheck = 3 Then
 
-                    txtSecurityCode.Text = strKeyGen.GenerateManualCustom(numLength.Value, 3, intCustomL, intCustomN, intCustomS)
+                    txtSecurityCode.Text = keyGen.GenerateManualCustom(numLength.Value, 3, blnCustomL, blnCustomN, blnCustomS)
 
                 End If
 
@@ -82,15 +82,15 @@ Public Class WPAControl
 
     Private Sub btnGenerateRandom_Click(sender As Object, e As EventArgs) Handles btnGenerateRandom.Click
 
-        Dim strKeyGen As New WPA
+        Dim keyGen As New WPA
         ' Each length matches its item's text. Index -1 leaves the key unchanged.
         Select Case cbSecurityType.SelectedIndex
             Case 0
-                txtSecurityCode.Text = strKeyGen.Generate64Bits(8)
+                txtSecurityCode.Text = keyGen.Generate64Bits(8)
             Case 1
-                txtSecurityCode.Text = strKeyGen.Generate160Bits(20)
+                txtSecurityCode.Text = keyGen.Generate160Bits(20)
             Case 2
-                txtSecurityCode.Text = strKeyGen.Generate504Bits(63)
+                txtSecurityCode.Text = keyGen.Generate504Bits(63)
         End Select
 
     End Sub
