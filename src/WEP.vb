@@ -22,7 +22,7 @@ Public Class WEP
         key = Encoding.ASCII.GetBytes(Final)
         ' Each allowed character is printable ASCII and takes one byte. With the dashes removed, 5
         ' characters give 10 hex digits.
-        hexKey = BitConverter.ToString(key).Replace("-", "").ToString.ToLower
+        hexKey = BitConverter.ToString(key).Replace("-", "").ToLower
         ' The joined result is returned, while asciiKey and hexKey also carry the two parts
         ' separately.
         Return asciiKey & hexKey
@@ -42,7 +42,7 @@ Public Class WEP
 
         asciiKey = Final
         key = Encoding.ASCII.GetBytes(Final)
-        hexKey = BitConverter.ToString(key).Replace("-", "").ToString.ToLower
+        hexKey = BitConverter.ToString(key).Replace("-", "").ToLower
         Return asciiKey & hexKey
 
     End Function
@@ -60,7 +60,7 @@ Public Class WEP
 
         asciiKey = Final
         key = Encoding.ASCII.GetBytes(Final)
-        hexKey = BitConverter.ToString(key).Replace("-", "").ToString.ToLower
+        hexKey = BitConverter.ToString(key).Replace("-", "").ToLower
         Return asciiKey & hexKey
 
     End Function
@@ -78,7 +78,7 @@ Public Class WEP
 
         asciiKey = Final
         key = Encoding.ASCII.GetBytes(Final)
-        hexKey = BitConverter.ToString(key).Replace("-", "").ToString.ToLower
+        hexKey = BitConverter.ToString(key).Replace("-", "").ToLower
         Return asciiKey & hexKey
     End Function
 
@@ -87,7 +87,7 @@ Public Class WEP
         Dim key As Byte()
         ' Characters outside ASCII become "?" bytes (3f). An empty phrase returns an empty string.
         key = Encoding.ASCII.GetBytes(Phrase)
-        Return BitConverter.ToString(key).Replace("-", "").ToString.ToLower
+        Return BitConverter.ToString(key).Replace("-", "").ToLower
 
     End Function
 

@@ -35,7 +35,7 @@ Public Class WEPControl
         If txtPhrase.TextLength > 0 Then
             ' Bits are eight per character plus 24, so 5 characters give 64-bit and 13 give
             ' 128-bit.
-            Me.lblSecurityType.Text = Val((txtPhrase.TextLength * 2 * 4) + 24) & "-bit"
+            Me.lblSecurityType.Text = ((txtPhrase.TextLength * 2 * 4) + 24) & "-bit"
         Else : lblSecurityType.Text = "0-bit"
         End If
 
